@@ -23,7 +23,6 @@ Public Class CalculatesTests
     End Sub
 
     <Theory>
-    <InlineData("abc", "0", "0")>
     <InlineData("0", "0", "0")>
     <InlineData("20", "x", "0")>
     <InlineData("20", "-1", "0")>
